@@ -44,6 +44,7 @@ Public Class Form1
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
+        ComputersDataSet.Sales.Rows.Clear()
         Me.CustomersTableAdapter.Fill(Me.ComputersDataSet.Customers)
         Me.CustomersAndComputerCountTableAdapter.Fill(Me.ComputersDataSet.CustomersAndComputerCount)
 
@@ -95,6 +96,7 @@ Public Class Form1
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
+        ComputersDataSet.Sales.Rows.Clear()
         Me.CustomersTableAdapter.Fill(Me.ComputersDataSet.Customers)
         Me.CustomersAndComputerCountTableAdapter.Fill(Me.ComputersDataSet.CustomersAndComputerCount)
 
@@ -113,6 +115,7 @@ Public Class Form1
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
         End Try
+        ComputersDataSet.Sales.Rows.Clear()
         Me.CustomersTableAdapter.Fill(Me.ComputersDataSet.Customers)
         Me.CustomersAndComputerCountTableAdapter.Fill(Me.ComputersDataSet.CustomersAndComputerCount)
 
