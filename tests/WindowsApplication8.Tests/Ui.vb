@@ -76,7 +76,7 @@ Friend Module Ui
         Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
-                Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f.Text = caption)
+                Dim shown As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f.Text = caption AndAlso Not f.InvokeRequired)
                 If shown Is Nothing Then Exit Sub
                 timer.Dispose()
                 Try
