@@ -111,6 +111,13 @@ Friend Module Ui
     Sub AnswerSaveDialog(file As String)
         Answer("Save As",
             Sub(dialog)
+                ' Mono's file dialog fills its file view on a thread of its own, and closing the
+                ' dialog while that thread runs can dead-lock; the answer lets it finish first.
+                Dim settled As Date = Date.Now.AddSeconds(1)
+                Do While Date.Now < settled
+                    Application.DoEvents()
+                    Thread.Sleep(20)
+                Loop
                 If file Is Nothing Then
                     Press(dialog, "Cancel")
                 Else
