@@ -108,7 +108,7 @@ Public Class JobTests
                 Assert.Equal(2, Shown(main, "SalesDataGridView").Count)
                 Assert.Contains("C1|Ahmed Ali|0100|2", Shown(main, "CustomersAndComputerCountDataGridView"))
             End Sub)
-        Assert.Contains("C1|PC-2|2300.75|12/15/2026 00:00:00", Rows("SELECT * FROM Sales"))
+        Assert.Contains("C1|PC-2|2300.75|" & New Date(2026, 12, 15).ToString(), Rows("SELECT * FROM Sales"))
     End Sub
 
     <Fact>

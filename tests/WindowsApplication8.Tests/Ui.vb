@@ -15,11 +15,11 @@ Friend Module Ui
     ''' Makes Computers.sdf from src/Computers.sql in a new folder, set as the DataDirectory, and
     ''' runs the seed SQL on it.
     ''' </summary>
-    Sub FreshDatabase(Optional seed As String = "")
+    Sub FreshDatabase(seed As String)
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Using connection As SqliteConnection = Open(), command As New SqliteCommand(IO.File.ReadAllText("Computers.sql") & seed, connection)
+        Using connection As SqliteConnection = Open(), command As New SqliteCommand(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Computers.sql")) & seed, connection)
             command.ExecuteNonQuery()
         End Using
     End Sub
