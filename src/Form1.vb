@@ -90,6 +90,7 @@ Public Class Form1
             Dim strr As String
             strr = CustomersDataGridView.SelectedRows(0).Cells(0).Value
             someString = InputBox("Enter the new name")
+            If someString = "" Then Exit Sub
             ' The name changes in the database only; the refills below make it visible.
             Me.CustomersTableAdapter.Update(someString, strr)
         Catch ex As Exception
@@ -110,6 +111,7 @@ Public Class Form1
             Dim strr As String
             strr = CustomersDataGridView.SelectedRows(0).Cells(0).Value
             someString = InputBox("Enter the new phone")
+            If someString = "" Then Exit Sub
             Me.CustomersTableAdapter.UpdateCustomerPhone(someString, strr)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
