@@ -22,9 +22,9 @@ Public Class Form1
         ComputersDataSet.Sales.Rows.Clear()
         Me.CustomersTableAdapter.Fill(Me.ComputersDataSet.Customers)
         If CustomersDataGridView1.SelectedRows.Count > 0 Then
-            Dim strr As String
-            strr = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
-            Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, strr)
+            Dim customerID As String
+            customerID = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
+            Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, customerID)
         End If
         Me.CustomersAndComputerCountTableAdapter.Fill(Me.ComputersDataSet.CustomersAndComputerCount)
 
@@ -34,12 +34,12 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If CustomersDataGridView.SelectedRows.Count = 0 Then Exit Sub
         Try
-            Dim myString As String
-            myString = CustomersDataGridView.SelectedRows(0).Cells(0).Value
+            Dim customerID As String
+            customerID = CustomersDataGridView.SelectedRows(0).Cells(0).Value
             ' The adapter deletes straight in the database, not through the dataset, so both
             ' tables are refilled afterwards. On an error only the message is shown and the grids
             ' keep their old rows.
-            Me.CustomersTableAdapter.Delete(myString)
+            Me.CustomersTableAdapter.Delete(customerID)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
@@ -60,9 +60,9 @@ Public Class Form1
             ' customer's computers.
             ComputersDataSet.Sales.Rows.Clear()
         Else
-            Dim strr As String
-            strr = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
-            Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, strr)
+            Dim customerID As String
+            customerID = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
+            Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, customerID)
         End If
     End Sub
 
@@ -74,25 +74,25 @@ Public Class Form1
         AddComputer.TextBox3.Text = CustomersDataGridView1.SelectedRows(0).Cells(1).Value
         AddComputer.ShowDialog()
 
-        Dim strr As String
+        Dim customerID As String
         ' ShowDialog blocks until the dialog closes, so this reload and the count report include
         ' the computer just added.
-        strr = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
-        Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, strr)
+        customerID = CustomersDataGridView1.SelectedRows(0).Cells(0).Value
+        Me.SalesTableAdapter.Fill(Me.ComputersDataSet.Sales, customerID)
 
         Me.CustomersAndComputerCountTableAdapter.Fill(Me.ComputersDataSet.CustomersAndComputerCount)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If CustomersDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim someString As String
+        Dim newName As String
         Try
-            Dim strr As String
-            strr = CustomersDataGridView.SelectedRows(0).Cells(0).Value
-            someString = InputBox("Enter the new name")
-            If someString = "" Then Exit Sub
+            Dim customerID As String
+            customerID = CustomersDataGridView.SelectedRows(0).Cells(0).Value
+            newName = InputBox("Enter the new name")
+            If newName = "" Then Exit Sub
             ' The name changes in the database only; the refills below make it visible.
-            Me.CustomersTableAdapter.Update(someString, strr)
+            Me.CustomersTableAdapter.Update(newName, customerID)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
@@ -106,13 +106,13 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If CustomersDataGridView.SelectedRows.Count = 0 Then Exit Sub
-        Dim someString As String
+        Dim newPhone As String
         Try
-            Dim strr As String
-            strr = CustomersDataGridView.SelectedRows(0).Cells(0).Value
-            someString = InputBox("Enter the new phone")
-            If someString = "" Then Exit Sub
-            Me.CustomersTableAdapter.UpdateCustomerPhone(someString, strr)
+            Dim customerID As String
+            customerID = CustomersDataGridView.SelectedRows(0).Cells(0).Value
+            newPhone = InputBox("Enter the new phone")
+            If newPhone = "" Then Exit Sub
+            Me.CustomersTableAdapter.UpdateCustomerPhone(newPhone, customerID)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Error")
             Exit Sub
@@ -132,7 +132,7 @@ Public Class Form1
         For I = 0 To ComputersDataSet.GetAllSales.Count - 1
             SalesFile = SalesFile & ComputersDataSet.GetAllSales.Rows(I).Item(0) & "," & _
             ComputersDataSet.GetAllSales.Rows(I).Item(1) & "," & ComputersDataSet.GetAllSales.Rows(I).Item(2) & _
-            "," & ComputersDataSet.GetAllSales.Rows(I).Item(3) & Chr(13) & Chr(10)
+            "," & ComputersDataSet.GetAllSales.Rows(I).Item(3) & vbCrLf
         Next
         ' Customers come from the in-memory table as last filled, while sales were just re-read;
         ' customer lines are written first. For example, 3 customers and 2 sales give 5 CRLF-ended
@@ -140,7 +140,7 @@ Public Class Form1
         Dim CustomersFile = ""
         For I = 0 To ComputersDataSet.Customers.Count - 1
             CustomersFile = CustomersFile & ComputersDataSet.Customers.Rows(I).Item(0) & "," & _
-            ComputersDataSet.Customers.Rows(I).Item(1) & "," & ComputersDataSet.Customers.Rows(I).Item(2) & Chr(13) & Chr(10)
+            ComputersDataSet.Customers.Rows(I).Item(1) & "," & ComputersDataSet.Customers.Rows(I).Item(2) & vbCrLf
         Next
         ' WriteAllText replaces any existing file at the chosen path.
         System.IO.File.WriteAllText(SaveFileDialog1.FileName, CustomersFile & SalesFile)
